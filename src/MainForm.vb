@@ -1,6 +1,6 @@
 Public Class MainForm
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Keep this address equal to the one in HomeButton_Click; it also replaces the designer's
         ' placeholder text.
         URL.Text = "http://www.baidu.com/index.html?yc"
