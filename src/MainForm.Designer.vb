@@ -26,7 +26,7 @@ Partial Class MainForm
         Me.URL = New System.Windows.Forms.TextBox
         Me.ForwardButton = New System.Windows.Forms.Button
         Me.BackButton = New System.Windows.Forms.Button
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.RefreshButton = New System.Windows.Forms.Button
         Me.GoButton = New System.Windows.Forms.Button
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
         Me.HomeButton = New System.Windows.Forms.Button
@@ -63,16 +63,16 @@ Partial Class MainForm
         Me.BackButton.Text = "后退"
         Me.BackButton.UseVisualStyleBackColor = False
         '
-        'Button1
+        'RefreshButton
         '
-        Me.Button1.BackColor = System.Drawing.Color.Yellow
-        Me.Button1.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.Button1.Location = New System.Drawing.Point(132, 12)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(38, 36)
-        Me.Button1.TabIndex = 4
-        Me.Button1.Text = "刷新"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.RefreshButton.BackColor = System.Drawing.Color.Yellow
+        Me.RefreshButton.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.RefreshButton.Location = New System.Drawing.Point(132, 12)
+        Me.RefreshButton.Name = "RefreshButton"
+        Me.RefreshButton.Size = New System.Drawing.Size(38, 36)
+        Me.RefreshButton.TabIndex = 4
+        Me.RefreshButton.Text = "刷新"
+        Me.RefreshButton.UseVisualStyleBackColor = False
         '
         'GoButton
         '
@@ -133,7 +133,7 @@ Partial Class MainForm
         Me.Controls.Add(Me.HomeButton)
         Me.Controls.Add(Me.WebBrowser1)
         Me.Controls.Add(Me.GoButton)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.RefreshButton)
         Me.Controls.Add(Me.BackButton)
         Me.Controls.Add(Me.ForwardButton)
         Me.Controls.Add(Me.URL)
@@ -147,7 +147,7 @@ Partial Class MainForm
     Friend WithEvents URL As System.Windows.Forms.TextBox
     Friend WithEvents ForwardButton As System.Windows.Forms.Button
     Friend WithEvents BackButton As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents RefreshButton As System.Windows.Forms.Button
     Friend WithEvents GoButton As System.Windows.Forms.Button
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents HomeButton As System.Windows.Forms.Button

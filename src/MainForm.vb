@@ -27,7 +27,7 @@ Public Class MainForm
         WebBrowser1.GoBack()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub RefreshButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
         ' Same action as ReloadButton.
         WebBrowser1.Refresh()
 
