@@ -105,7 +105,7 @@ Partial Class MainForm
         'ReloadButton
         '
         Me.ReloadButton.BackColor = System.Drawing.Color.Yellow
-        Me.ReloadButton.Image = CType(resources.GetObject("pr.Image"), System.Drawing.Image)
+        Me.ReloadButton.Image = CType(resources.GetObject("ReloadButton.Image"), System.Drawing.Image)
         Me.ReloadButton.ImageAlign = System.Drawing.ContentAlignment.TopCenter
         Me.ReloadButton.Location = New System.Drawing.Point(829, 11)
         Me.ReloadButton.Name = "ReloadButton"
